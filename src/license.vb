@@ -1,0 +1,3 @@
+Public Class license
+
+End Class
