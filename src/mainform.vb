@@ -38,9 +38,9 @@ Public Class mainform
             iLength = txtOpen.Text.Trim.Length
             iDecimalLocation = txtOpen.Text.Trim.IndexOf(".")
             ' Decimal places come from the Open entry alone. A point at index 0, as in ".25",
-            ' counts as no decimals. Example: "1234.50" has length 7 and its point at 4, so 7 - 1
-            ' - 4 = 2 places.
-            If iDecimalLocation > 0 Then
+            ' counts too; IndexOf gives -1 only when there is no point. Example: "1234.50" has
+            ' length 7 and its point at 4, so 7 - 1 - 4 = 2 places.
+            If iDecimalLocation >= 0 Then
                 iFormatNumber = iLength - 1 - iDecimalLocation
             Else
                 iFormatNumber = 0

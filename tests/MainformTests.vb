@@ -54,6 +54,12 @@ Public Class MainformTests
         Assert.Equal({"9.00", "10.00", "11.00", "12.00", "8.00", "7.00", "6.00", pivotHigh, pivotLow}, results.Select(Function(name) Box(name).Text))
     End Sub
 
+    <Fact>
+    Public Sub CalculateCountsTheDecimalsOfAnOpenWrittenWithALeadingPoint()
+        Assert.Null(Calculate(".25", ".30", ".20", ".28"))
+        Assert.Equal("0.26", Box("txtPivot").Text)
+    End Sub
+
     <Theory>
     <InlineData("9.50", "", "1 or more data entry boxes contain an invalid value")>
     <InlineData("7.50", "8.00", "Day's LOW cannot be greater than Day's OPEN")>
